@@ -11,11 +11,11 @@ Partial Public Class Fm1
 
 #Region " 退出程序确认 "
     Public Sub S_Fm1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        ' Cancel is always set first, so the form never closes by itself; the program ends only
-        ' through Application.Exit when the user clicks OK.
+        ' Cancel is set first, so the form stays open unless the user clicks OK; then it closes and,
+        ' as the main form, ends the program.
         e.Cancel = True
         If MsgBox("您确定退出?", vbOKCancel + vbQuestion, "有谱了...") = vbOK Then
-            Application.Exit()
+            e.Cancel = False
         End If
     End Sub
 #End Region

@@ -11,7 +11,7 @@ Partial Public Class Fm1
         s_rad_sel_cln()
         '-------------------------------------
         Dim d As New Control
-        Dim t As String = Application.StartupPath & "\kssq.mdb"
+        Dim t As String = System.IO.Path.Combine(Application.StartupPath, "kssq.mdb")
         If My.Computer.FileSystem.FileExists(t) Then
 
             S_kill_blue()

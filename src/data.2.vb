@@ -3,6 +3,38 @@ Partial Public Class data
 
 #Region "直接录入"
 #Region "文本输入设置"
+    Private Sub data_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Every draw, ordered by period, so grid row i is table row i; view 1 is the designer's active view.
+        Me.TbTableAdapter.FillBy2(Me.KssqDataSet.tb)
+        s_releasbtn(1)
+    End Sub
+    Private Sub Cbx_d_qnum_Sel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cbx_d_qnum.SelectedIndexChanged
+        ' Mode 0 empties the number too, which raises this event with nothing chosen.
+        If Cbx_d_qnum.Text = Nothing Then Exit Sub
+        s_d_wardinput(1)
+        Tbx_d_r1.Focus()
+    End Sub
+    Private Sub Tbxd1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbx_d_r1.TextChanged
+        If Tbx_d_r1.TextLength = Tbx_d_r1.MaxLength Then
+            If Tbx_d_r2.Text <> "" Then Tbx_d_r2.SelectAll()
+            Tbx_d_r2.Focus()
+        End If
+        s_d_wardinput()
+    End Sub
+    Private Sub Tbxd2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbx_d_r2.TextChanged
+        If Tbx_d_r2.TextLength = Tbx_d_r2.MaxLength Then
+            If Tbx_d_r3.Text <> "" Then Tbx_d_r3.SelectAll()
+            Tbx_d_r3.Focus()
+        End If
+        s_d_wardinput()
+    End Sub
+    Private Sub Tbxd3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbx_d_r3.TextChanged
+        If Tbx_d_r3.TextLength = Tbx_d_r3.MaxLength Then
+            If Tbx_d_r4.Text <> "" Then Tbx_d_r4.SelectAll()
+            Tbx_d_r4.Focus()
+        End If
+        s_d_wardinput()
+    End Sub
     Private Sub Tbxd4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbx_d_r4.TextChanged
         ' Jumps to the next box once this one is full. Selecting an existing value lets the next
         ' keystrokes replace it.
@@ -496,6 +528,13 @@ Partial Public Class data
     ''' grid shows the table in the same order. Only columns 4 to 31 are coloured. Cells holding
     ''' anything other than the three marks keep their current colour.
     ''' </summary>
+    Private Sub TbDataGridView_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles TbDataGridView.CellFormatting
+        ' An empty picture cell (DBNull) is shown empty.
+        If IsDBNull(e.Value) AndAlso TypeOf TbDataGridView.Columns(e.ColumnIndex) Is DataGridViewImageColumn Then
+            e.Value = Nothing
+            e.FormattingApplied = True
+        End If
+    End Sub
     Public Sub s_DataGridView_color()
         Dim i, p As Integer
         For i = 0 To TbDataGridView.Rows.Count - 1

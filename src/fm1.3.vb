@@ -570,7 +570,7 @@ Partial Public Class Fm1
         Dim ctl As New System.Windows.Forms.Control
         ' The history window needs kssq.mdb beside the executable. Without it only an error
         ' message is shown.
-        Dim strFileName As String = Application.StartupPath & "\kssq.mdb"
+        Dim strFileName As String = System.IO.Path.Combine(Application.StartupPath, "kssq.mdb")
         If My.Computer.FileSystem.FileExists(strFileName) Then
             data.Show()
             ' Activate and Normal bring the window forward when it is already open or minimised.
