@@ -202,7 +202,7 @@ Partial Public Class Fm1
 
     'Two numbers as "NN NN", smaller first.
     Function F_pair(ByVal x As Integer, ByVal y As Integer) As String
-        Return F_sort_two(x, y, 0).ToString("#00") & " " & F_sort_two(x, y, 1).ToString("#00")
+        Return CInt(F_sort_two(x, y, 0)).ToString("#00") & " " & CInt(F_sort_two(x, y, 1)).ToString("#00")
     End Function
 
     'Numbers as "NN NN ... NN".

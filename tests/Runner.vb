@@ -7,6 +7,7 @@ Imports System.Reflection
 Module Runner
     <STAThread()>
     Function Main(ByVal args As String()) As Integer
+        AddHandler Application.ThreadException, Sub(s, e) Ui.Failure = e.Exception
         Dim passed As Integer = 0, failed As Integer = 0
         Dim tests = (From t In GetType(Runner).Assembly.GetTypes() From m In t.GetMethods(BindingFlags.Public Or BindingFlags.Static)
                      Where m.Name.StartsWith("Test") AndAlso (args.Length = 0 OrElse m.Name.Contains(args(0)))
@@ -15,6 +16,8 @@ Module Runner
             Try
                 Ui.Reset()
                 m.Invoke(Nothing, Nothing)
+                Ui.Pump(50)
+                If Ui.Failure IsNot Nothing Then Throw Ui.Failure
                 passed += 1
                 Console.WriteLine("PASS " & m.DeclaringType.Name & "." & m.Name)
             Catch ex As Exception
