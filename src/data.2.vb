@@ -59,9 +59,9 @@ Partial Public Class data
         s_d_wardinput()
     End Sub
     Private Sub Tbxdblue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tbx_d_blue.TextChanged
-        ' After the last ball, focus moves to Save so Enter stores the draw.
-        If Tbx_d_blue.TextLength = Tbx_d_blue.MaxLength Then Btn_d_sv.Focus()
+        ' After the last ball, focus moves to Save so Enter stores the draw; Save is enabled first.
         s_d_wardinput()
+        If Tbx_d_blue.TextLength = Tbx_d_blue.MaxLength Then Btn_d_sv.Focus()
     End Sub
 
 #End Region
