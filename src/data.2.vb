@@ -529,9 +529,10 @@ Partial Public Class data
     ''' anything other than the three marks keep their current colour.
     ''' </summary>
     Private Sub TbDataGridView_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles TbDataGridView.CellFormatting
-        ' An empty picture cell (DBNull) is shown empty.
+        ' An empty picture cell (DBNull) is shown as an empty picture.
+        Static empty As New Bitmap(1, 1)
         If IsDBNull(e.Value) AndAlso TypeOf TbDataGridView.Columns(e.ColumnIndex) Is DataGridViewImageColumn Then
-            e.Value = Nothing
+            e.Value = empty
             e.FormattingApplied = True
         End If
     End Sub
