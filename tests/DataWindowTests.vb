@@ -1,13 +1,6 @@
 Imports kssq
 
 Module DataWindowTests
-    Private Function DataWindow() As data
-        Dim f As Fm1 = MainWindow()
-        f.Tool_data.PerformClick()
-        Pump(100)
-        Return CType(Application.OpenForms("data"), data)
-    End Function
-
     Public Sub TestDataWindowOpensFilledInOrderOnViewOne()
         SaveDraws("2009041 01 02 03 04 05 06 07")
         Dim d As data = DataWindow()
@@ -40,13 +33,6 @@ Module DataWindowTests
 End Module
 
 Module DataEntryTests
-    Private Function DataWindow() As data
-        Dim f As Fm1 = MainWindow()
-        f.Tool_data.PerformClick()
-        Pump(100)
-        Return CType(Application.OpenForms("data"), data)
-    End Function
-
     Private Sub Type(ByVal d As data, ByVal draw As String)
         Dim n As String() = draw.Split(" "c)
         Dim boxes As TextBox() = {d.Tbx_d_r1, d.Tbx_d_r2, d.Tbx_d_r3, d.Tbx_d_r4, d.Tbx_d_r5, d.Tbx_d_r6, d.Tbx_d_blue}
@@ -151,8 +137,11 @@ Module DataEntryTests
             Next
         Next
         d.S_allyn_update()
-        Dim marks As Func(Of String, String) = Function(s) String.Join(",", Enumerable.Range(4, 28).Where(Function(c) Not {5, 7, 9, 11, 13, 15, 17, 19, 21, 23, 26, 29}.Contains(c)).Select(Function(c) Stored(s)(c).ToString()))
-        ' columns 4 6 8 10 12 14 16 18 20 22 24 25 27 28 30 31
+        ' The mark and count columns, read back from kssq.mdb.
+        Dim marks As Func(Of String, String) = Function(s)
+                                                   Dim row As DataRow = Stored(s)
+                                                   Return String.Join(",", {4, 6, 8, 10, 12, 14, 16, 18, 20, 22, 24, 25, 27, 28, 30, 31}.Select(Function(c) row(c).ToString()))
+                                               End Function
         Same("×,√,×,√,×,×,×,,,√,3,★,4,★,3,★", marks("2009040"), "hits and misses of 2009040")
         Same("√,×,√,×,√,√,√,,,×,0,×,0,×,2,√", marks("2009041"), "hits and misses of 2009041")
         Same("?,,,,,,,,,,?,?,,,,", marks("2009042"), "waiting for the draw")

@@ -64,6 +64,13 @@ Module Ui
         Return f
     End Function
 
+    ''' <summary>The data window, opened from the main window's toolbar.</summary>
+    Function DataWindow() As kssq.data
+        MainWindow().Tool_data.PerformClick()
+        Pump(100)
+        Return CType(Application.OpenForms("data"), kssq.data)
+    End Function
+
     ''' <summary>
     ''' Chooses the period in the list: the expiry check runs, shows its message and locks the box. The
     ''' test goes on behind it with the period in the box and S_time_yn(1).
