@@ -523,11 +523,6 @@ Partial Public Class data
         Me.TbTableAdapter.Update(Me.KssqDataSet.tb)
     End Sub
 #End Region
-    ''' <summary>
-    ''' Grid row i and column p are read from table row i and column p. This holds only while the
-    ''' grid shows the table in the same order. Only columns 4 to 31 are coloured. Cells holding
-    ''' anything other than the three marks keep their current colour.
-    ''' </summary>
     Private Sub TbDataGridView_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles TbDataGridView.CellFormatting
         ' An empty picture cell (DBNull) is shown as an empty picture.
         Static empty As New Bitmap(1, 1)
@@ -536,6 +531,11 @@ Partial Public Class data
             e.FormattingApplied = True
         End If
     End Sub
+    ''' <summary>
+    ''' Grid row i and column p are read from table row i and column p. This holds only while the
+    ''' grid shows the table in the same order. Only columns 4 to 31 are coloured. Cells holding
+    ''' anything other than the three marks keep their current colour.
+    ''' </summary>
     Public Sub s_DataGridView_color()
         Dim i, p As Integer
         For i = 0 To TbDataGridView.Rows.Count - 1
