@@ -12,11 +12,16 @@ Partial Public Class Fm1
         lb_blue_result.Text = "？"
     End Sub
 
+    'The twelve radios of G_award, in their five groups.
+    Function F_award_rads() As RadioButton()
+        Return New RadioButton() {Rad_j, Rad_r, Rad_d, Rad_x, Rad_z, Rad_h, Rad_y0, Rad_y1, Rad_y2, Rad_killa, Rad_killb, Rad_killab}
+    End Function
+
     ''' <summary>
     ''' 全清 is enabled while any radio of G_award is checked.
     ''' </summary>
     Public Sub s_rad_btnstation()
-        Dim rad As RadioButton() = {Rad_j, Rad_r, Rad_d, Rad_x, Rad_z, Rad_h, Rad_y0, Rad_y1, Rad_y2, Rad_killa, Rad_killb, Rad_killab}
+        Dim rad As RadioButton() = F_award_rads()
         Dim k As Integer
         btn_rad_cln.Enabled = False
         For k = 0 To rad.Length - 1
@@ -29,7 +34,7 @@ Partial Public Class Fm1
     ''' radio raises CheckedChanged and s_rad_btnstation.
     ''' </summary>
     Public Sub s_rad_sel_cln()
-        Dim rad As RadioButton() = {Rad_j, Rad_r, Rad_d, Rad_x, Rad_z, Rad_h, Rad_y0, Rad_y1, Rad_y2, Rad_killa, Rad_killb, Rad_killab}
+        Dim rad As RadioButton() = F_award_rads()
         Dim k As Integer
         For k = 0 To rad.Length - 1
             rad(k).Checked = False
@@ -178,11 +183,10 @@ Partial Public Class Fm1
         'Pictures: the unregistered version shows a ball only where s_date_saverecord keeps the value.
         Dim pic_r As Bitmap() = F_redball()
         Dim g As Control
-        For Each g In G_kred.Controls
-            If TypeOf g Is PictureBox Then g.Visible = True : CType(g, PictureBox).Image = pic_r(34)
-        Next
-        For Each g In G_comered.Controls
-            If TypeOf g Is PictureBox Then g.Visible = True : CType(g, PictureBox).Image = pic_r(34)
+        For Each box As GroupBox In {G_kred, G_comered}
+            For Each g In box.Controls
+                If TypeOf g Is PictureBox Then g.Visible = True : CType(g, PictureBox).Image = pic_r(34)
+            Next
         Next
         Pbx_nosame3.Image = pic_r(Val(Mid(lb_sv_kdingw34.Text, 1, 2)))
         Pbx_nosame4.Image = pic_r(Val(Mid(lb_sv_kdingw34.Text, 4, 2)))
