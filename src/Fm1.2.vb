@@ -171,12 +171,12 @@ Partial Public Class Fm1
 
         Dim col_tmep1 = New Collection
         Dim a() As Integer
-        For rb = 1 To r1.Count
-            For rc = 1 To r2.Count
-                If r2(rc) <> r1(rb) Then
-                    col_tmep1.Add(r2(rc))
-                End If
+        For rc = 1 To r2.Count
+            For rb = 1 To r1.Count
+                If r2(rc) = r1(rb) Then Exit For
             Next
+            ' The inner loop ends with rb past r1.Count only when no r1 value matched.
+            If rb > r1.Count Then col_tmep1.Add(r2(rc))
         Next
 
         col = New Collection

@@ -506,13 +506,12 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 0 And Val(tbx_rnd
     End Sub
 
     ''' <summary>
-    ''' Even, big and remainder 0 or 2 leaves 10 and 16. The number 12 has remainder 0, and 14 has
-    ''' remainder 2.
+    ''' Even, big and remainder 0 or 2 leaves 12 and 14. The numbers 10 and 16 have remainder 1.
     ''' </summary>
     Public Sub rads_x_j_y1()
         Dim a(3), ct, i As Integer
         Dim x(3) As String
-        a(1) = 10 : a(2) = 16
+        a(1) = 12 : a(2) = 14
         ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2))
         For i = 1 To 2
             If x(1) = "y" And x(2) = "y" Then msg_worry() : Exit For

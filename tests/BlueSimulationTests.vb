@@ -36,6 +36,15 @@ Module BlueSimulationTests
         Next
         Messages()
         d.rad_unsel_all()
+        For Each l As Label In {d.lb_w1, d.lb_w2, d.lb_w3, d.lb_w4, d.lb_w5, d.lb_w6, d.lb_w7}
+            l.Text = "10"
+        Next
+        d.lb_w2.Text = "16"
+        d.Rad_x.Checked = True : d.Rad_j.Checked = True : d.Rad_y1.Checked = True
+        d.take_blue()
+        Messages()
+        Check(d.tbx_rnd_blue.Text = "12" Or d.tbx_rnd_blue.Text = "14", "big even ball of remainder 0 or 2: " & d.tbx_rnd_blue.Text)
+        d.rad_unsel_all()
         d.lb_w1.Text = "04" : d.lb_w2.Text = "06"
         d.Rad_j.Checked = True : d.Rad_d.Checked = True : d.Rad_y2.Checked = True
         d.take_blue()

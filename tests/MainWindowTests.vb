@@ -48,6 +48,9 @@ Module MainWindowTests
         Same(Space(21) & f.lb_sv_come13.Text.Substring(21, 2) & Space(4) & f.lb_sv_come13.Text.Substring(27, 2) & Space(4) & f.lb_sv_come13.Text.Substring(33, 2), row(26), "saved A group")
         Same("03 04 05 16 20 30|02 08 15 16 22 28", Stored("2009048")(1) & "|" & Stored("2009049")(1), "saved reds")
         Same("03 13 10", String.Join(" ", Stored("2009047")(2), Stored("2009048")(2), Stored("2009049")(2)), "saved blues")
+        Dim r1 As New Collection, r2 As New Collection
+        r1.Add(1) : r1.Add(2) : r2.Add(2) : r2.Add(3)
+        Same("3", String.Join(" ", CType(f.F_remain_col(r1, r2), Collection).Cast(Of Object)()), "F_remain_col drops every value of the first list")
     End Sub
 
     Public Sub TestCalculateCancelChangesNothing()

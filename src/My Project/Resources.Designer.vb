@@ -928,6 +928,12 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property k60() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("k60"), System.Drawing.Bitmap)
+            End Get
+        End Property
+
         Friend ReadOnly Property k6() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("k6"), System.Drawing.Bitmap)
