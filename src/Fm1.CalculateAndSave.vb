@@ -1,5 +1,3 @@
-Imports System.Data.OleDb
-Imports System.Data
 Partial Public Class Fm1
     Inherits System.Windows.Forms.Form
 
@@ -10,7 +8,6 @@ Partial Public Class Fm1
     Public Sub s_dis_calresult()
         s_rad_sel_cln()
         '-------------------------------------
-        Dim d As New Control
         Dim t As String = System.IO.Path.Combine(Application.StartupPath, "kssq.mdb")
         If My.Computer.FileSystem.FileExists(t) Then
 

@@ -567,7 +567,6 @@ Partial Public Class Fm1
     End Sub
 
     Private Sub Tool_data_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tool_data.Click
-        Dim ctl As New System.Windows.Forms.Control
         ' The history window needs kssq.mdb beside the executable. Without it only an error
         ' message is shown.
         Dim strFileName As String = System.IO.Path.Combine(Application.StartupPath, "kssq.mdb")

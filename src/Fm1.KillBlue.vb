@@ -1,7 +1,3 @@
-Imports System.Drawing.Bitmap
-
-Imports System.Data.OleDb
-
 Partial Public Class Fm1
     Inherits System.Windows.Forms.Form
 
@@ -401,7 +397,7 @@ Partial Public Class Fm1
         ' Collection is 1-based, so remain12coll(1)..(9) hold elements 0..8 of the F_remain
         ' result. F_remain is called again on each pass.
         For i = 1 To 9
-            remain12coll.Add((F_remain(righttwo, orige))(i - 1)) ' Add
+            remain12coll.Add((F_remain(righttwo, orige))(i - 1))
         Next
 
         Dim righr_10bcoll As New Collection
@@ -409,49 +405,49 @@ Partial Public Class Fm1
         Dim killcoll As New Collection
         If a Mod 3 = 0 Then
             For k1 = 1 To 7
-                righr_10bcoll.Add(remain12coll(k1 + 1)) ' Add
+                righr_10bcoll.Add(remain12coll(k1 + 1))
             Next
-            left_5bcoll.Add(righr_10bcoll(1)) ' Add
-            left_5bcoll.Add(righr_10bcoll(3)) ' Add
-            left_5bcoll.Add(righr_10bcoll(4)) ' Add
-            left_5bcoll.Add(righr_10bcoll(6)) ' Add
-            left_5bcoll.Add(righr_10bcoll(7)) ' Add
+            left_5bcoll.Add(righr_10bcoll(1))
+            left_5bcoll.Add(righr_10bcoll(3))
+            left_5bcoll.Add(righr_10bcoll(4))
+            left_5bcoll.Add(righr_10bcoll(6))
+            left_5bcoll.Add(righr_10bcoll(7))
 
-            killcoll.Add(righr_10bcoll(3)) ' Add
-            killcoll.Add(righr_10bcoll(4)) ' Add
-            killcoll.Add(righr_10bcoll(6)) ' Add
+            killcoll.Add(righr_10bcoll(3))
+            killcoll.Add(righr_10bcoll(4))
+            killcoll.Add(righr_10bcoll(6))
         ElseIf a Mod 3 = 1 Then
-            righr_10bcoll.Add(remain12coll(2)) ' Add
-            righr_10bcoll.Add(remain12coll(3)) ' Add
-            righr_10bcoll.Add(remain12coll(5)) ' Add
-            righr_10bcoll.Add(remain12coll(6)) ' Add
-            righr_10bcoll.Add(remain12coll(7)) ' Add
-            righr_10bcoll.Add(remain12coll(8)) ' Add
-            righr_10bcoll.Add(remain12coll(9)) ' Add
+            righr_10bcoll.Add(remain12coll(2))
+            righr_10bcoll.Add(remain12coll(3))
+            righr_10bcoll.Add(remain12coll(5))
+            righr_10bcoll.Add(remain12coll(6))
+            righr_10bcoll.Add(remain12coll(7))
+            righr_10bcoll.Add(remain12coll(8))
+            righr_10bcoll.Add(remain12coll(9))
             For k2 = 3 To 7
-                left_5bcoll.Add(remain12coll(k2)) ' Add
+                left_5bcoll.Add(remain12coll(k2))
             Next
 
-            killcoll.Add(righr_10bcoll(1)) ' Add
-            killcoll.Add(righr_10bcoll(3)) ' Add
-            killcoll.Add(righr_10bcoll(5)) ' Add
+            killcoll.Add(righr_10bcoll(1))
+            killcoll.Add(righr_10bcoll(3))
+            killcoll.Add(righr_10bcoll(5))
 
 
         ElseIf a Mod 3 = 2 Then
-            righr_10bcoll.Add(remain12coll(1)) ' Add
-            righr_10bcoll.Add(remain12coll(3)) ' Add
-            righr_10bcoll.Add(remain12coll(4)) ' Add
-            righr_10bcoll.Add(remain12coll(6)) ' Add
-            righr_10bcoll.Add(remain12coll(7)) ' Add
-            righr_10bcoll.Add(remain12coll(8)) ' Add
-            righr_10bcoll.Add(remain12coll(9)) ' Add
+            righr_10bcoll.Add(remain12coll(1))
+            righr_10bcoll.Add(remain12coll(3))
+            righr_10bcoll.Add(remain12coll(4))
+            righr_10bcoll.Add(remain12coll(6))
+            righr_10bcoll.Add(remain12coll(7))
+            righr_10bcoll.Add(remain12coll(8))
+            righr_10bcoll.Add(remain12coll(9))
             For k1 = 1 To 5
-                left_5bcoll.Add(remain12coll(k1)) ' Add
+                left_5bcoll.Add(remain12coll(k1))
             Next
 
-            killcoll.Add(righr_10bcoll(2)) ' Add
-            killcoll.Add(righr_10bcoll(5)) ' Add
-            killcoll.Add(righr_10bcoll(7)) ' Add
+            killcoll.Add(righr_10bcoll(2))
+            killcoll.Add(righr_10bcoll(5))
+            killcoll.Add(righr_10bcoll(7))
 
         End If
         lb_dadi10blue.Text = ""

@@ -1,8 +1,6 @@
 Partial Public Class data
     Inherits System.Windows.Forms.Form
 
-#Region " Windows 窗体设计器生成的代码 "
-#End Region
     ''' <summary>
     ''' This marks Item(4) by checking Item(2) against the list in Item(3). Each s_yn_ method writes
     ''' only its own result column and never reads a column another one writes, so the methods can

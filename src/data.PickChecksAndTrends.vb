@@ -1,10 +1,3 @@
-Imports System
-Imports System.Drawing
-Imports System.Windows.Forms
-Imports System.Xml.Serialization
-Imports System.Drawing.Printing
-Imports System.Drawing.Image
-
 Partial Public Class data
     Inherits System.Windows.Forms.Form
 

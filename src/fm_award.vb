@@ -203,10 +203,10 @@ L0:     rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 3 = 2 Then GoTo L0 Else playi
     ''' follow the same pattern, with their own lists.
     ''' </summary>
     Public Sub rads_j_d()
-        Dim a(5), ct, i As Integer
+        Dim a(5), i As Integer
         Dim x(5) As String
         a(1) = 2 : a(2) = 4 : a(3) = 6 : a(4) = 8
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4))
         For i = 1 To 4
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Then
@@ -215,10 +215,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 0 And Val(tbx_rnd
         Next
     End Sub
     Public Sub rads_j_x()
-        Dim a(5), ct, i As Integer
+        Dim a(5), i As Integer
         Dim x(5) As String
         a(1) = 10 : a(2) = 12 : a(3) = 14 : a(4) = 16
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4))
         For i = 1 To 4
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Then
@@ -232,10 +232,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 0 And Val(tbx_rnd
     ''' place but not the other breaks the msg_worry check.
     ''' </summary>
     Public Sub rads_j_y0()
-        Dim a(7), ct, i As Integer
+        Dim a(7), i As Integer
         Dim x(7) As String
         a(1) = 2 : a(2) = 4 : a(3) = 8 : a(4) = 10 : a(5) = 14 : a(6) = 16
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5)) : x(6) = rnd_k7_yn(a(6))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5)) : x(6) = rnd_k7_yn(a(6))
         For i = 1 To 6
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" And x(5) = "y" And x(6) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Or x(5) = "n" Or x(6) = "n" Then
@@ -244,10 +244,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 0 And (Val(tbx_rn
         Next
     End Sub
     Public Sub rads_j_y1()
-        Dim a(6), ct, i As Integer
+        Dim a(6), i As Integer
         Dim x(6) As String
         a(1) = 2 : a(2) = 6 : a(3) = 8 : a(4) = 12 : a(5) = 14
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
         For i = 1 To 5
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" And x(5) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Or x(5) = "n" Then
@@ -256,10 +256,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 0 And (Val(tbx_rn
         Next
     End Sub
     Public Sub rads_j_y2()
-        Dim a(6), ct, i As Integer
+        Dim a(6), i As Integer
         Dim x(6) As String
         a(1) = 4 : a(2) = 6 : a(3) = 10 : a(4) = 12 : a(5) = 16
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
         For i = 1 To 5
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" And x(5) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Or x(5) = "n" Then
@@ -269,10 +269,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 0 And (Val(tbx_rn
     End Sub
 
     Public Sub rads_r_d()
-        Dim a(5), ct, i As Integer
+        Dim a(5), i As Integer
         Dim x(5) As String
         a(1) = 1 : a(2) = 3 : a(3) = 5 : a(4) = 7
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4))
         For i = 1 To 4
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Then
@@ -281,10 +281,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 1 And Val(tbx_rnd
         Next
     End Sub
     Public Sub rads_r_x()
-        Dim a(5), ct, i As Integer
+        Dim a(5), i As Integer
         Dim x(5) As String
         a(1) = 9 : a(2) = 11 : a(3) = 13 : a(4) = 15
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4))
         For i = 1 To 4
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Then
@@ -294,10 +294,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 1 And Val(tbx_rnd
     End Sub
 
     Public Sub rads_r_y0()
-        Dim a(6), ct, i As Integer
+        Dim a(6), i As Integer
         Dim x(6) As String
         a(1) = 1 : a(2) = 5 : a(3) = 7 : a(4) = 11 : a(5) = 13
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
         For i = 1 To 5
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" And x(5) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Or x(5) = "n" Then
@@ -306,10 +306,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 1 And (Val(tbx_rn
         Next
     End Sub
     Public Sub rads_r_y1()
-        Dim a(6), ct, i As Integer
+        Dim a(6), i As Integer
         Dim x(6) As String
         a(1) = 3 : a(2) = 5 : a(3) = 9 : a(4) = 11 : a(5) = 15
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
         For i = 1 To 5
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" And x(5) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Or x(5) = "n" Then
@@ -318,10 +318,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 1 And (Val(tbx_rn
         Next
     End Sub
     Public Sub rads_r_y2()
-        Dim a(7), ct, i As Integer
+        Dim a(7), i As Integer
         Dim x(7) As String
         a(1) = 1 : a(2) = 3 : a(3) = 7 : a(4) = 9 : a(5) = 13 : a(6) = 15
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5)) : x(6) = rnd_k7_yn(a(6))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5)) : x(6) = rnd_k7_yn(a(6))
         For i = 1 To 6
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" And x(5) = "y" And x(6) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Or x(5) = "n" Or x(6) = "n" Then
@@ -335,10 +335,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 1 And (Val(tbx_rn
     ''' x(1) to x(6).
     ''' </summary>
     Public Sub rads_d_y0()
-        Dim a(7), ct, i As Integer
+        Dim a(7), i As Integer
         Dim x(7) As String
         a(1) = 1 : a(2) = 2 : a(3) = 4 : a(4) = 5 : a(5) = 7 : a(6) = 8
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5)) : x(6) = rnd_k7_yn(a(6))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5)) : x(6) = rnd_k7_yn(a(6))
         For i = 1 To 6
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" And x(5) = "y" And x(6) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Or x(5) = "n" Or x(6) = "n" Then
@@ -348,10 +348,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) < 9 And (Val(tbx_rnd_blue
     End Sub
 
     Public Sub rads_d_y1()
-        Dim a(6), ct, i As Integer
+        Dim a(6), i As Integer
         Dim x(6) As String
         a(1) = 2 : a(2) = 3 : a(3) = 5 : a(4) = 6 : a(5) = 8
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
         For i = 1 To 5
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" And x(5) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Or x(5) = "n" Then
@@ -360,10 +360,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) < 9 And (Val(tbx_rnd_blue
         Next
     End Sub
     Public Sub rads_d_y2()
-        Dim a(6), ct, i As Integer
+        Dim a(6), i As Integer
         Dim x(6) As String
         a(1) = 1 : a(2) = 3 : a(3) = 4 : a(4) = 6 : a(5) = 7
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
         For i = 1 To 5
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" And x(5) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Or x(5) = "n" Then
@@ -373,10 +373,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) < 9 And (Val(tbx_rnd_blue
     End Sub
 
     Public Sub rads_x_y0()
-        Dim a(6), ct, i As Integer
+        Dim a(6), i As Integer
         Dim x(6) As String
         a(1) = 10 : a(2) = 11 : a(3) = 13 : a(4) = 14 : a(5) = 16
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
         For i = 1 To 5
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" And x(5) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Or x(5) = "n" Then
@@ -386,10 +386,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) > 8 And (Val(tbx_rnd_blue
     End Sub
 
     Public Sub rads_x_y1()
-        Dim a(6), ct, i As Integer
+        Dim a(6), i As Integer
         Dim x(6) As String
         a(1) = 9 : a(2) = 11 : a(3) = 12 : a(4) = 14 : a(5) = 15
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5))
         For i = 1 To 5
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" And x(5) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Or x(5) = "n" Then
@@ -398,10 +398,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) > 8 And (Val(tbx_rnd_blue
         Next
     End Sub
     Public Sub rads_x_y2()
-        Dim a(7), ct, i As Integer
+        Dim a(7), i As Integer
         Dim x(6) As String
         a(1) = 9 : a(2) = 10 : a(3) = 12 : a(4) = 13 : a(5) = 15 : a(6) = 16
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5)) : x(6) = rnd_k7_yn(a(6))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3)) : x(4) = rnd_k7_yn(a(4)) : x(5) = rnd_k7_yn(a(5)) : x(6) = rnd_k7_yn(a(6))
         For i = 1 To 6
             If x(1) = "y" And x(2) = "y" And x(3) = "y" And x(4) = "y" And x(5) = "y" And x(6) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Or x(4) = "n" Or x(5) = "n" Or x(6) = "n" Then
@@ -412,10 +412,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) > 8 And (Val(tbx_rnd_blue
 
 
     Public Sub rads_d_j_y0()
-        Dim a(4), ct, i As Integer
+        Dim a(4), i As Integer
         Dim x(4) As String
         a(1) = 2 : a(2) = 4 : a(3) = 8
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
         For i = 1 To 3
             If x(1) = "y" And x(2) = "y" And x(3) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Then
@@ -425,10 +425,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 0 And Val(tbx_rnd
     End Sub
 
     Public Sub rads_d_j_y1()
-        Dim a(4), ct, i As Integer
+        Dim a(4), i As Integer
         Dim x(4) As String
         a(1) = 2 : a(2) = 6 : a(3) = 8
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
         For i = 1 To 3
             If x(1) = "y" And x(2) = "y" And x(3) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Then
@@ -442,10 +442,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 0 And Val(tbx_rnd
     ''' also has remainder 2.
     ''' </summary>
     Public Sub rads_d_j_y2()
-        Dim a(3), ct, i As Integer
+        Dim a(3), i As Integer
         Dim x(3) As String
         a(1) = 4 : a(2) = 6
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2))
         For i = 1 To 2
             If x(1) = "y" And x(2) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Then
@@ -455,10 +455,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 0 And Val(tbx_rnd
     End Sub
 
     Public Sub rads_d_r_y0()
-        Dim a(4), ct, i As Integer
+        Dim a(4), i As Integer
         Dim x(4) As String
         a(1) = 1 : a(2) = 5 : a(3) = 7
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
         For i = 1 To 3
             If x(1) = "y" And x(2) = "y" And x(3) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Then
@@ -468,10 +468,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 1 And Val(tbx_rnd
     End Sub
 
     Public Sub rads_d_r_y1()
-        Dim a(3), ct, i As Integer
+        Dim a(3), i As Integer
         Dim x(3) As String
         a(1) = 3 : a(2) = 5
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2))
         For i = 1 To 2
             If x(1) = "y" And x(2) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Then
@@ -480,10 +480,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 1 And Val(tbx_rnd
         Next
     End Sub
     Public Sub rads_d_r_y2()
-        Dim a(4), ct, i As Integer
+        Dim a(4), i As Integer
         Dim x(4) As String
         a(1) = 1 : a(2) = 3 : a(3) = 7
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
         For i = 1 To 3
             If x(1) = "y" And x(2) = "y" And x(3) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Then
@@ -493,10 +493,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 1 And Val(tbx_rnd
     End Sub
 
     Public Sub rads_x_j_y0()
-        Dim a(4), ct, i As Integer
+        Dim a(4), i As Integer
         Dim x(4) As String
         a(1) = 10 : a(2) = 14 : a(3) = 16
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
         For i = 1 To 3
             If x(1) = "y" And x(2) = "y" And x(3) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Then
@@ -509,10 +509,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 0 And Val(tbx_rnd
     ''' Even, big and remainder 0 or 2 leaves 12 and 14. The numbers 10 and 16 have remainder 1.
     ''' </summary>
     Public Sub rads_x_j_y1()
-        Dim a(3), ct, i As Integer
+        Dim a(3), i As Integer
         Dim x(3) As String
         a(1) = 12 : a(2) = 14
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2))
         For i = 1 To 2
             If x(1) = "y" And x(2) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Then
@@ -521,10 +521,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 0 And Val(tbx_rnd
         Next
     End Sub
     Public Sub rads_x_j_y2()
-        Dim a(4), ct, i As Integer
+        Dim a(4), i As Integer
         Dim x(4) As String
         a(1) = 10 : a(2) = 12 : a(3) = 16
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
         For i = 1 To 3
             If x(1) = "y" And x(2) = "y" And x(3) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Then
@@ -534,10 +534,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 0 And Val(tbx_rnd
     End Sub
 
     Public Sub rads_x_r_y0()
-        Dim a(3), ct, i As Integer
+        Dim a(3), i As Integer
         Dim x(3) As String
         a(1) = 11 : a(2) = 13
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2))
         For i = 1 To 2
             If x(1) = "y" And x(2) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Then
@@ -546,10 +546,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 1 And Val(tbx_rnd
         Next
     End Sub
     Public Sub rads_x_r_y1()
-        Dim a(4), ct, i As Integer
+        Dim a(4), i As Integer
         Dim x(4) As String
         a(1) = 9 : a(2) = 11 : a(3) = 15
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
         For i = 1 To 3
             If x(1) = "y" And x(2) = "y" And x(3) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Then
@@ -562,10 +562,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 1 And Val(tbx_rnd
     ''' for msg_worry to fire.
     ''' </summary>
     Public Sub rads_x_r_y2()
-        Dim a(3), ct, i As Integer
+        Dim a(3), i As Integer
         Dim x(3) As String
         a(1) = 9 : a(2) = 15 : a(3) = 13
-        ct = a(i) : x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
+        x(1) = rnd_k7_yn(a(1)) : x(2) = rnd_k7_yn(a(2)) : x(3) = rnd_k7_yn(a(3))
         For i = 1 To 3
             If x(1) = "y" And x(2) = "y" And x(3) = "y" Then msg_worry() : Exit For
             If x(1) = "n" Or x(2) = "n" Or x(3) = "n" Then
