@@ -339,7 +339,7 @@ Partial Public Class Fm1
         Next
         Btn_reddadi.Enabled = False
     End Sub
-#Region "test"
+#Region "录入框与过滤选项"
     Private Sub T1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T1.TextChanged
         ' A full field moves focus to the next one. Existing text there is selected so typing
         ' replaces it. Fields run T1 to T15, then Btn_ok.

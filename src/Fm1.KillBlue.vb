@@ -109,19 +109,19 @@ Partial Public Class Fm1
     End Sub
     '*****************************************************
     Sub s_dis_Lbper(ByVal n As Integer)
-        Dim pbx_array(9) As Label
-        pbx_array(0) = Lb_reg1
-        pbx_array(1) = Lb_per1
-        pbx_array(2) = Lb_per2
-        pbx_array(3) = Lb_per3
-        pbx_array(4) = Lb_per4
-        pbx_array(5) = Lb_per5
-        pbx_array(6) = Lb_per6
+        Dim lb_array(9) As Label
+        lb_array(0) = Lb_reg1
+        lb_array(1) = Lb_per1
+        lb_array(2) = Lb_per2
+        lb_array(3) = Lb_per3
+        lb_array(4) = Lb_per4
+        lb_array(5) = Lb_per5
+        lb_array(6) = Lb_per6
 
 
-        pbx_array(7) = Lb_c1
-        pbx_array(8) = Lb_c2
-        pbx_array(9) = Lb_c3
+        lb_array(7) = Lb_c1
+        lb_array(8) = Lb_c2
+        lb_array(9) = Lb_c3
 
         Dim i As Integer
         ' n = 0 hides all ten labels, and n = 1 shows all ten. Any other n besides 2 changes
@@ -129,20 +129,20 @@ Partial Public Class Fm1
         If n = 0 Then
             i = 0
             Do While i <= 9
-                pbx_array(i).Visible = False
+                lb_array(i).Visible = False
                 i = i + 1
             Loop
         ElseIf n = 1 Then
             i = 0
             Do While i <= 9
-                pbx_array(i).Visible = True
+                lb_array(i).Visible = True
                 i = i + 1
             Loop
         ElseIf n = 2 Then
             ' Starting at 1 skips Lb_reg1, so n = 2 leaves its current visibility as it is.
             i = 1
             Do While i <= 9
-                pbx_array(i).Visible = True
+                lb_array(i).Visible = True
                 i = i + 1
             Loop
         End If
@@ -400,54 +400,54 @@ Partial Public Class Fm1
             remain12coll.Add((F_remain(righttwo, orige))(i - 1))
         Next
 
-        Dim righr_10bcoll As New Collection
+        Dim right_10bcoll As New Collection
         Dim left_5bcoll As New Collection
         Dim killcoll As New Collection
         If a Mod 3 = 0 Then
             For k1 = 1 To 7
-                righr_10bcoll.Add(remain12coll(k1 + 1))
+                right_10bcoll.Add(remain12coll(k1 + 1))
             Next
-            left_5bcoll.Add(righr_10bcoll(1))
-            left_5bcoll.Add(righr_10bcoll(3))
-            left_5bcoll.Add(righr_10bcoll(4))
-            left_5bcoll.Add(righr_10bcoll(6))
-            left_5bcoll.Add(righr_10bcoll(7))
+            left_5bcoll.Add(right_10bcoll(1))
+            left_5bcoll.Add(right_10bcoll(3))
+            left_5bcoll.Add(right_10bcoll(4))
+            left_5bcoll.Add(right_10bcoll(6))
+            left_5bcoll.Add(right_10bcoll(7))
 
-            killcoll.Add(righr_10bcoll(3))
-            killcoll.Add(righr_10bcoll(4))
-            killcoll.Add(righr_10bcoll(6))
+            killcoll.Add(right_10bcoll(3))
+            killcoll.Add(right_10bcoll(4))
+            killcoll.Add(right_10bcoll(6))
         ElseIf a Mod 3 = 1 Then
-            righr_10bcoll.Add(remain12coll(2))
-            righr_10bcoll.Add(remain12coll(3))
-            righr_10bcoll.Add(remain12coll(5))
-            righr_10bcoll.Add(remain12coll(6))
-            righr_10bcoll.Add(remain12coll(7))
-            righr_10bcoll.Add(remain12coll(8))
-            righr_10bcoll.Add(remain12coll(9))
+            right_10bcoll.Add(remain12coll(2))
+            right_10bcoll.Add(remain12coll(3))
+            right_10bcoll.Add(remain12coll(5))
+            right_10bcoll.Add(remain12coll(6))
+            right_10bcoll.Add(remain12coll(7))
+            right_10bcoll.Add(remain12coll(8))
+            right_10bcoll.Add(remain12coll(9))
             For k2 = 3 To 7
                 left_5bcoll.Add(remain12coll(k2))
             Next
 
-            killcoll.Add(righr_10bcoll(1))
-            killcoll.Add(righr_10bcoll(3))
-            killcoll.Add(righr_10bcoll(5))
+            killcoll.Add(right_10bcoll(1))
+            killcoll.Add(right_10bcoll(3))
+            killcoll.Add(right_10bcoll(5))
 
 
         ElseIf a Mod 3 = 2 Then
-            righr_10bcoll.Add(remain12coll(1))
-            righr_10bcoll.Add(remain12coll(3))
-            righr_10bcoll.Add(remain12coll(4))
-            righr_10bcoll.Add(remain12coll(6))
-            righr_10bcoll.Add(remain12coll(7))
-            righr_10bcoll.Add(remain12coll(8))
-            righr_10bcoll.Add(remain12coll(9))
+            right_10bcoll.Add(remain12coll(1))
+            right_10bcoll.Add(remain12coll(3))
+            right_10bcoll.Add(remain12coll(4))
+            right_10bcoll.Add(remain12coll(6))
+            right_10bcoll.Add(remain12coll(7))
+            right_10bcoll.Add(remain12coll(8))
+            right_10bcoll.Add(remain12coll(9))
             For k1 = 1 To 5
                 left_5bcoll.Add(remain12coll(k1))
             Next
 
-            killcoll.Add(righr_10bcoll(2))
-            killcoll.Add(righr_10bcoll(5))
-            killcoll.Add(righr_10bcoll(7))
+            killcoll.Add(right_10bcoll(2))
+            killcoll.Add(right_10bcoll(5))
+            killcoll.Add(right_10bcoll(7))
 
         End If
         lb_dadi10blue.Text = ""

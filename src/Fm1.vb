@@ -34,7 +34,7 @@ Partial Public Class Fm1
 #End Region
 
 #Region " 期号控制判断 "
-    Private Sub Com1_Sel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cbx_qnum.SelectedIndexChanged
+    Private Sub Cbx_qnum_Sel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cbx_qnum.SelectedIndexChanged
         data.Close()
         Me.TbTableAdapter1.FillBy2(Me.KssqDataSet1.tb)
         Dim tNow As DateTime = Now()
@@ -169,21 +169,21 @@ Partial Public Class Fm1
         Dim b As Integer
         Dim col As Collection
 
-        Dim col_tmep1 = New Collection
+        Dim col_temp = New Collection
         Dim a() As Integer
         For rc = 1 To r2.Count
             For rb = 1 To r1.Count
                 If r2(rc) = r1(rb) Then Exit For
             Next
             ' The inner loop ends with rb past r1.Count only when no r1 value matched.
-            If rb > r1.Count Then col_tmep1.Add(r2(rc))
+            If rb > r1.Count Then col_temp.Add(r2(rc))
         Next
 
         col = New Collection
-        ' An empty col_tmep1 gives an empty array here, and the returned collection is then empty.
-        ReDim a(col_tmep1.Count - 1)
-        For rc = 1 To col_tmep1.Count
-            a(rc - 1) = col_tmep1.Item(rc)
+        ' An empty col_temp gives an empty array here, and the returned collection is then empty.
+        ReDim a(col_temp.Count - 1)
+        For rc = 1 To col_temp.Count
+            a(rc - 1) = col_temp.Item(rc)
         Next
         For b = 1 To (F_sort_delditto(a).count)
             col.Add(F_sort_delditto(a)(b))

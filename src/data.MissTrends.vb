@@ -26,13 +26,13 @@ Partial Public Class data
 
         k = 0
 
-        codelen = kssqDataSet.tb.Rows.Count - 1
+        codelen = KssqDataSet.tb.Rows.Count - 1
 
         For i = k To codelen
 
             '特殊球
 
-            a = Val(Mid(kssqDataSet.tb.Rows(i).Item(2).ToString, 1, 2))
+            a = Val(Mid(KssqDataSet.tb.Rows(i).Item(2).ToString, 1, 2))
             b = a Mod 2
 
             t = a Mod 3
@@ -52,7 +52,7 @@ Partial Public Class data
 
             ' Traits are worked out before this check, but a row with an empty column 2 keeps
             ' whatever its cells already held.
-            If kssqDataSet.tb.Rows(i).Item(2).ToString <> "" Then
+            If KssqDataSet.tb.Rows(i).Item(2).ToString <> "" Then
                 ' Within each group exactly one cell gets an image and the rest are set to
                 ' Nothing, so images from an earlier run are cleared. For 7, cell 102 gets
                 ' image(2) and cell 101 is cleared.
@@ -318,23 +318,23 @@ Partial Public Class data
         k_count_le(16) = 39
 
         k = 0
-        l = kssqDataSet.tb.Rows.Count - 1
+        l = KssqDataSet.tb.Rows.Count - 1
 
         ' The For bounds are fixed on entry, so reusing k as the inner counter below does not
         ' change this loop.
         For i = k To l
             If s = 1 Then
                 '双色球遗漏计算
-                If kssqDataSet.tb.Rows(i).Item(1).ToString <> "" Then
+                If KssqDataSet.tb.Rows(i).Item(1).ToString <> "" Then
                     Dim wb(6) As Integer
                     ' Column 1 is read as six two-character numbers starting at positions 1, 4, 7,
                     ' 10, 13 and 16, with one separator character between them.
-                    wb(1) = Val(Mid(kssqDataSet.tb.Rows(i).Item(1).ToString, 1, 2))
-                    wb(2) = Val(Mid(kssqDataSet.tb.Rows(i).Item(1).ToString, 4, 2))
-                    wb(3) = Val(Mid(kssqDataSet.tb.Rows(i).Item(1).ToString, 7, 2))
-                    wb(4) = Val(Mid(kssqDataSet.tb.Rows(i).Item(1).ToString, 10, 2))
-                    wb(5) = Val(Mid(kssqDataSet.tb.Rows(i).Item(1).ToString, 13, 2))
-                    wb(6) = Val(Mid(kssqDataSet.tb.Rows(i).Item(1).ToString, 16, 2))
+                    wb(1) = Val(Mid(KssqDataSet.tb.Rows(i).Item(1).ToString, 1, 2))
+                    wb(2) = Val(Mid(KssqDataSet.tb.Rows(i).Item(1).ToString, 4, 2))
+                    wb(3) = Val(Mid(KssqDataSet.tb.Rows(i).Item(1).ToString, 7, 2))
+                    wb(4) = Val(Mid(KssqDataSet.tb.Rows(i).Item(1).ToString, 10, 2))
+                    wb(5) = Val(Mid(KssqDataSet.tb.Rows(i).Item(1).ToString, 13, 2))
+                    wb(6) = Val(Mid(KssqDataSet.tb.Rows(i).Item(1).ToString, 16, 2))
                     k = 1
                     Do While k <= 33
                         For j = 1 To 6 '遗漏计算
@@ -367,10 +367,10 @@ Partial Public Class data
 
                 '前三直选的遗漏计算
 
-                If kssqDataSet.tb.Rows(i).Item(2).ToString <> "" Then
+                If KssqDataSet.tb.Rows(i).Item(2).ToString <> "" Then
                     ' Cells 85 to 100 hold the 16 columns. They do not overlap the 101 to 109
                     ' range used by s_zoushi_ccui.
-                    a = Val(Mid(kssqDataSet.tb.Rows(i).Item(2).ToString, 1, 2))
+                    a = Val(Mid(KssqDataSet.tb.Rows(i).Item(2).ToString, 1, 2))
 
                     k = 1
                     ' If a is outside 1 to 16, no column resets and all 16 counts advance.

@@ -221,11 +221,11 @@ Partial Public Class data
     ''' Clear needs any box filled, Save needs all seven.
     ''' </summary>
     Public Sub s_d_wardinput(Optional ByVal s As Integer = 5) '5输入时，1恢复原样，0清空
-        Dim day() As TextBox = {Tbx_d_r1, Tbx_d_r2, Tbx_d_r3, Tbx_d_r4, Tbx_d_r5, Tbx_d_r6, Tbx_d_blue}
+        Dim tbx_d() As TextBox = {Tbx_d_r1, Tbx_d_r2, Tbx_d_r3, Tbx_d_r4, Tbx_d_r5, Tbx_d_r6, Tbx_d_blue}
         Dim p, i As Integer
         p = 0
         For i = 0 To 6
-            If Not day(i).Text = "" Then p = p + 1
+            If Not tbx_d(i).Text = "" Then p = p + 1
             If p > 0 Then
                 Btn_d_cln.Enabled = True
             Else
@@ -238,9 +238,9 @@ Partial Public Class data
             End If
             ' Clearing a box raises its TextChanged handler, which calls this again with the
             ' default 5. Those nested calls only reset the two buttons.
-            If s = 0 Then Cbx_d_qnum.Text = Nothing : day(i).Text = "" : day(i).BackColor = Color.Gainsboro : day(i).Enabled = False
+            If s = 0 Then Cbx_d_qnum.Text = Nothing : tbx_d(i).Text = "" : tbx_d(i).BackColor = Color.Gainsboro : tbx_d(i).Enabled = False
             ' Undoes the grey, disabled state left by mode 0.
-            If s = 1 Then day(i).BackColor = Color.White : day(i).Enabled = True
+            If s = 1 Then tbx_d(i).BackColor = Color.White : tbx_d(i).Enabled = True
         Next i
     End Sub
 #End Region
@@ -512,7 +512,7 @@ Partial Public Class data
         End If
     End Sub
 #End Region
-#Region "datagridviiew"
+#Region "DataGridView"
     ''' <summary>
     ''' Validate and EndEdit push any pending cell edit into the table before the adapter writes the
     ''' changes to the database.
