@@ -668,10 +668,10 @@ L0:             rnd_blue() : If Val(tbx_rnd_blue.Text) Mod 2 = 1 And Val(tbx_rnd
     ''' the information icon.
     ''' </summary>
     Public Sub msg_worry()
-        MsgBox("抱歉:" & Chr(13) + Chr(10) + Chr(13) + Chr(10) _
-               & "排除程序已杀蓝号B组后," & Chr(13) + Chr(10) _
-               & "再找不到符合您所选条件的蓝球!" & Chr(13) + Chr(10) + Chr(13) + Chr(10) _
-               & "请修改出号条件后再试!", 0 + 64 + 0, "条件更改...")
+        MsgBox("抱歉:" & vbCrLf & vbCrLf _
+               & "排除程序已杀蓝号B组后," & vbCrLf _
+               & "再找不到符合您所选条件的蓝球!" & vbCrLf & vbCrLf _
+               & "请修改出号条件后再试!", MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, "条件更改...")
     End Sub
 
 
